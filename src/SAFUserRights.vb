@@ -15,10 +15,7 @@ Public Enum SAFUserRights
 	sur_Add = &H8     ' Add
 	sur_Delete = &H10 ' Delete
 	sur_Aggregate = &H100    ' Aggregate
-	''' <summary>
-	''' Same value as sur_Aggregate, so &amp;H100 reads as both rights.
-	''' </summary>
-	sur_Certify = &H100    ' Certify
+	sur_Certify = &H800    ' Certify
 	sur_StateChange = &H200    ' State change
 	sur_MakeBookings = &H400     ' this right is for transaction form only (user can purge this record)
 	sur_Inheritable = 65535    ' these rights are inheritable (calculated over a field)

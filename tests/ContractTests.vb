@@ -37,6 +37,7 @@ Public Class ContractTests
         Assert.Equal({3, 12, 15, 23}, {CInt(SAFDataType.dbInteger), CInt(SAFDataType.dbMemo), CInt(SAFDataType.dbGUID), CInt(SAFDataType.dbTimeStamp)})
         Assert.Equal(SAFUserRights.sur_All, SAFUserRights.sur_Specific Or SAFUserRights.sur_Inheritable)
         Assert.Equal(SAFUserRights.sur_None, SAFUserRights.sur_AcceptDoc And SAFUserRights.sur_Inheritable)
+        Assert.Equal(SAFUserRights.sur_None, SAFUserRights.sur_Certify And SAFUserRights.sur_Aggregate)
     End Sub
 
     <Fact>
